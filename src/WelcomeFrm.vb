@@ -1,0 +1,102 @@
+Public Class WelcomeFrm
+
+    Private Sub WelcomeFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Runs before LocalizeForm so the form is localized in the language just chosen.
+        LanguageSelectionDialog.ShowDialog()
+        GlobalizationClass.LocalizeForm(CType(Me, Form))
+        ' Appends to the label's existing text. The relative file name is resolved against the
+        ' current directory.
+        lblVersion.Text &= FileVersionInfo.GetVersionInfo("calvevan.exe").ProductVersion
+        ' Split("\")(0) takes the drive part of the current directory, e.g. "D:\setup" gives "D:".
+        ' Anything other than a CD-ROM drive switches to express mode.
+        If New IO.DriveInfo(My.Computer.FileSystem.CurrentDirectory.Split("\")(0)).DriveType <> IO.DriveType.CDRom Then
+            btnLearn.Enabled = False
+            MyInfo.IsExpressMode = True
+        End If
+        AddHandler Me.FormClosing, New FormClosingEventHandler(AddressOf ClosingMethod)
+        Dim co As Object
+        ' Only direct children of the form are wired. A button placed inside a container would get
+        ' no handlers.
+        For Each co In Me.Controls
+            If TypeOf co Is Button Then
+                AddHandler DirectCast(co, Button).Click, _
+                           New EventHandler(AddressOf LinkClickedHandler)
+                AddHandler DirectCast(co, Button).MouseMove, _
+                           New Windows.Forms.MouseEventHandler(AddressOf MouseMoveHandler)
+                AddHandler DirectCast(co, Button).MouseLeave, _
+                           New EventHandler(AddressOf MouseLeaveHandler)
+            End If
+        Next
+    End Sub
+    Private Sub LinkClickedHandler(ByVal sender As Object, _
+                            ByVal e As System.EventArgs)
+        sender.image = My.Resources._12button_pressed
+        ' Buttons are told apart by Name, so renaming a button in the designer still matches.
+        Select Case sender.name
+            Case btnPrerequres.Name
+                Me.Hide()
+                ReqFrm.Show()
+            Case btnSite.Name
+                Dim Process As Process
+                Try
+                    Dim startInfo As New ProcessStartInfo()
+                    With startInfo
+                        .FileName = sender.tag
+                    End With
+                    Process = Process.Start(startInfo)
+                Catch ex As Exception
+                    WriteDump(ex)
+                    Me.Hide()
+                    ErrDlgFrm.Show()
+                End Try
+            Case btnInstall.Name
+                Me.Hide()
+                LicenseFrm.Show()
+            Case btnLearn.Name
+                Me.Hide()
+                MediaFrm.Show()
+            Case btnHelp.Name
+                ' Express mode is set only in Load, off a CD-ROM. The help file then comes from
+                ' the Tag URL instead of the local help.chm.
+                If MyInfo.IsExpressMode = True Then
+                    Dim Process As Process
+                    Try
+                        Dim startInfo As New ProcessStartInfo()
+                        With startInfo
+                            .FileName = sender.tag
+                        End With
+                        Process = Process.Start(startInfo)
+                    Catch ex As Exception
+                        WriteDump(ex)
+                        Me.Hide()
+                        ErrDlgFrm.Show()
+                    End Try
+                Else
+                    Dim Process As Process
+                    Try
+                        Dim startInfo As New ProcessStartInfo()
+                        With startInfo
+                            .FileName = CurDir() & "\" & "help.chm"
+                        End With
+                        Process = Process.Start(startInfo)
+                    Catch ex As Exception
+                        WriteDump(ex)
+                        Me.Hide()
+                        ErrDlgFrm.Show()
+                    End Try
+                End If
+        End Select
+    End Sub
+    Private Sub MouseMoveHandler(ByVal sender As Object, _
+                               ByVal e As Windows.Forms.MouseEventArgs)
+        sender.Image = My.Resources._12button_over
+    End Sub
+    Private Sub MouseLeaveHandler(ByVal sender As Object, _
+                                 ByVal e As System.EventArgs)
+        sender.Image = My.Resources._12button_default
+    End Sub
+
+    Private Sub btnInstall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInstall.Click
+
+    End Sub
+End Class
