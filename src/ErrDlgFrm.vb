@@ -5,7 +5,7 @@ Public Class ErrDlgFrm
     Dim errCount As Integer = 0
 
     Private Sub BtnSendViaEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendViaEmail.Click
-        Dim client As New SmtpClient("smtp.vendor.example")
+        Dim client As New SmtpClient()
         client.Credentials = New System.Net.NetworkCredential("notice@vendor.example", "<smtp-password>")
         Dim message As New MailMessage
         With message
@@ -28,9 +28,9 @@ Public Class ErrDlgFrm
             MessageBox.Show(GetResourceValue("ErrorSendingDumpMessageText") & exMsgError.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             errCount += 1
         End Try
-        ' The drive is the text before the first backslash of the source path, so "D:\setup" gives
-        ' "D:". Cleanup is skipped when that drive is a CD drive.
-        Dim cleanupDir As New System.IO.DriveInfo(MyInfo.MySrcPath.Split("\"c)(0))
+        ' The drive is the root of the source path, so "D:\setup" gives "D:\". Cleanup is skipped
+        ' when that drive is a CD drive.
+        Dim cleanupDir As New System.IO.DriveInfo(IO.Path.GetPathRoot(MyInfo.MySrcPath))
         If cleanupDir.DriveType <> DriveType.CDRom Then
             Try
                 If CreateCmdFile("cleanup.bat") Then
@@ -65,7 +65,7 @@ Public Class ErrDlgFrm
             message4Text = String.Format(message4Text, My.Computer.FileSystem.SpecialDirectories.Temp)
         End If
         MessageBox.Show(message4Text, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Dim cleanupDir As New System.IO.DriveInfo(MyInfo.MySrcPath.Split("\"c)(0))
+        Dim cleanupDir As New System.IO.DriveInfo(IO.Path.GetPathRoot(MyInfo.MySrcPath))
         If cleanupDir.DriveType <> DriveType.CDRom Then
             If CreateCmdFile("cleanup.bat") Then
                 If Not StartProcess(MyInfo.MyInstallPath, "cleanup.bat") Then

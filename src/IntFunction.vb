@@ -120,8 +120,7 @@ Public Class IntFunction
     ''' </summary>
     ''' <returns>Возвращает true если есть достаточное количество места для установки дистрибутива</returns>
     Public Shared Function CheckFreeSpace(ByVal DriveName As String, ByVal size As Object) As Boolean
-        DriveName = String.Format("{0}\", DriveName)
-        ' DriveName such as "C:" becomes "C:\" to match DriveInfo.Name. If no drive matches, the
+        ' DriveName is a root such as "C:\", as DriveInfo.Name gives it. If no drive matches, the
         ' loop ends and the function returns False without setting an error.
         For Each tmpDrive As System.IO.DriveInfo In My.Computer.FileSystem.Drives
             If tmpDrive.Name Like DriveName Then

@@ -72,10 +72,10 @@ Public Class PlacementFrm
                 If (.SelectedPath > "" AndAlso IO.Directory.Exists(.SelectedPath)) Then
 
 
-                    ' Only the drive part of the path is checked: "D:\Apps\bb" splits to "D:". If
+                    ' Only the drive part of the path is checked: "D:\Apps\bb" gives "D:\". If
                     ' the check fails, the chosen path is neither shown nor stored, and Next stays
                     ' disabled.
-                    If Not CheckFreeSpace(.SelectedPath.Split("\")(0), 20000) Then
+                    If Not CheckFreeSpace(IO.Path.GetPathRoot(.SelectedPath), 20000) Then
                         Me.btnNextStep.Enabled = False
                     Else
                         Me.ErrorProvider1.SetError(Me.TextBox1, Nothing)
@@ -104,8 +104,8 @@ Public Class PlacementFrm
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' Runs on every edit, typed or assigned, so Next is enabled only while the drive of the
-        ' current text passes the check; only passing text is stored.
-        If Not CheckFreeSpace(Me.TextBox1.Text.Split("\")(0), 20000) Then
+        ' current text passes the check; only passing text is stored. Empty text has no root.
+        If Me.TextBox1.Text = "" OrElse Not CheckFreeSpace(IO.Path.GetPathRoot(Me.TextBox1.Text), 20000) Then
             Me.btnNextStep.Enabled = False
         Else
             Me.btnNextStep.Enabled = True

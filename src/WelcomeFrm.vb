@@ -7,9 +7,9 @@ Public Class WelcomeFrm
         ' Appends to the label's existing text. The relative file name is resolved against the
         ' current directory.
         lblVersion.Text &= FileVersionInfo.GetVersionInfo("calvevan.exe").ProductVersion
-        ' Split("\")(0) takes the drive part of the current directory, e.g. "D:\setup" gives "D:".
+        ' GetPathRoot takes the drive of the current directory, e.g. "D:\setup" gives "D:\".
         ' Anything other than a CD-ROM drive switches to express mode.
-        If New IO.DriveInfo(My.Computer.FileSystem.CurrentDirectory.Split("\")(0)).DriveType <> IO.DriveType.CDRom Then
+        If New IO.DriveInfo(IO.Path.GetPathRoot(My.Computer.FileSystem.CurrentDirectory)).DriveType <> IO.DriveType.CDRom Then
             btnLearn.Enabled = False
             MyInfo.IsExpressMode = True
         End If

@@ -1,0 +1,86 @@
+Public Class InstallTests
+    Private ReadOnly InstallPath As String = Path.Combine(Path.GetTempPath(), "calvevan-install-" & Guid.NewGuid.ToString("N"))
+    Private License As Byte() = {&H4C, &H49, &H43, 0, &HFF}
+
+    ''' <summary>
+    ''' Runs InstallFrm, as the licence-mode page shows it, until its timer hides it.
+    ''' </summary>
+    Private Function Install(ByVal FullMode As Boolean, ByVal SrcPath As String, ByVal OperativeDB As String, ByVal ParamArray Archives() As String) As InstallFrm
+        Application.CurrentCulture = New Globalization.CultureInfo("en-US")
+        UseStandIn()
+        With IntFunction.MyInfo
+            .MySrcPath = SrcPath
+            .MyInstallPath = InstallPath
+            .MyDBPath = DataFolder & "/"
+            .OperativeDB = OperativeDB
+            .LicenseBinaryData = License
+        End With
+        For Index As Integer = 0 To 13
+            IntFunction.MyInfo(Index) = If(Index < Archives.Length, Archives(Index), Nothing)
+        Next
+        WizardForms.FunctionalLimitationsFrm.RBFull.Checked = FullMode
+        WizardForms.CompliteFrm.Hide()
+        WizardForms.ErrDlgFrm.Hide()
+
+        Dim Frm As New InstallFrm
+        Frm.Show()
+        Assert.True(Pump(Function() Not Frm.Visible))
+        Return Frm
+    End Function
+
+    Private Function DistBin() As String
+        Return Path.Combine(StubsFolder, "dist") & "\Bin\"
+    End Function
+
+    <Fact>
+    Public Sub FullInstallCopiesRestoresLicensesAndMakesShortcuts()
+        Dim Frm As InstallFrm = Install(True, DistBin, "oper_full", "arch_full1", "arch_full2")
+
+        Assert.True(WizardForms.CompliteFrm.Visible)
+        Assert.Equal(Frm.ProgressBar1.Maximum, Frm.ProgressBar1.Value)
+        For Each Name As String In {"Edocs.exe", "Help.chm", "operative.bak", "archive.bak"}
+            Assert.True(File.Exists(Path.Combine(InstallPath, Name)), Name)
+        Next
+        For Each DB As String In {"oper_full", "arch_full1", "arch_full2"}
+            Assert.True(File.Exists(Path.Combine(DataFolder, DB & ".mdf")), DB)
+            Assert.True(File.Exists(Path.Combine(DataFolder, DB & "_log.ldf")), DB)
+        Next
+        Assert.Contains("4c494300ff", File.ReadAllText(Path.Combine(DataFolder, "oper_full.mdf")))
+        Dim Desktop As String = File.ReadAllText(Path.Combine(FileIO.SpecialDirectories.Desktop, "bb workspace.lnk"))
+        Assert.Contains("Target=" & InstallPath & "\Edocs.exe", Desktop)
+        Dim Group As String = Path.Combine(FileIO.SpecialDirectories.Programs, "bb workspace")
+        Assert.True(File.Exists(Path.Combine(Group, "bb workspace.lnk")))
+        Assert.Contains("Target=" & InstallPath & "\Help.chm", File.ReadAllText(Path.Combine(Group, "bb workspace Help.lnk")))
+    End Sub
+
+    <Fact>
+    Public Sub TrialInstallWritesNoLicense()
+        Install(False, DistBin, "oper_trial")
+
+        Assert.True(WizardForms.CompliteFrm.Visible)
+        Assert.DoesNotContain("hex", File.ReadAllText(Path.Combine(DataFolder, "oper_trial.mdf")))
+    End Sub
+
+    <Fact>
+    Public Sub MissingBackupEndsOnErrDlgFrmWithTheServersError()
+        Dim NoBackups As String = InstallPath & "-src"
+        Directory.CreateDirectory(NoBackups)
+        File.WriteAllText(Path.Combine(NoBackups, "Edocs.exe"), "")
+
+        Install(False, NoBackups & "\", "oper_missing")
+
+        Assert.True(WizardForms.ErrDlgFrm.Visible)
+        Assert.Contains(IntFunction.MyInfo.GetErrMsg, Function(Msg) Msg.StartsWith("Cannot open backup device"))
+        Assert.False(File.Exists(Path.Combine(DataFolder, "oper_missing.mdf")))
+    End Sub
+
+    <Fact>
+    Public Sub FullInstallWithoutLicenseDataStopsBeforeCopying()
+        License = Nothing
+        Install(True, DistBin, "oper_nolicense")
+
+        Assert.True(WizardForms.ErrDlgFrm.Visible)
+        Assert.Contains("An installation setting is missing: License", IntFunction.MyInfo.GetErrMsg)
+        Assert.False(Directory.Exists(InstallPath))
+    End Sub
+End Class
