@@ -87,6 +87,7 @@ class Server:
 
     # statements -------------------------------------------------------------------------------
     def execute(self, session, sql, params):
+        """Runs one statement: gives (result set as (columns, rows) or None, row count, info messages)."""
         text = sql.strip().rstrip(';').strip()
         with LOCK:
             if re.fullmatch(r'(exec(ute)?\s+)?(sys\.)?sp_helpfile', text, re.I):
@@ -121,7 +122,7 @@ class Server:
             rows.append([f['logical'], i, f['filename'], 'PRIMARY' if f['type'] == 'D' else None,
                          '%d KB' % max(1, math.ceil(size / 1024)), 'Unlimited', '10%',
                          'data only' if f['type'] == 'D' else 'log only'])
-        return columns, rows, []
+        return (columns, rows), len(rows), []
 
     def restore(self, db, disk, options, params):
         db, disk = self.value(db, params), self.value(disk, params)
@@ -370,11 +371,10 @@ class Handler(socketserver.BaseRequestHandler):
                 sql, params = self.rpc_call(reader)
             else:
                 sql, params = reader.take(len(data)).decode('utf-16le'), {}
-            columns, count, infos = server.execute(session, sql, params)
+            result, count, infos = server.execute(session, sql, params)
             out = b''.join(message(n, t, cls=0, token=0xAB) for n, t in infos)
-            if columns is not None:
-                out += result_set(columns, count)
-                count = len(count)
+            if result is not None:
+                out += result_set(*result)
             if rpc:
                 return out + done(0xFF, 0, count) + struct.pack('<Bi', 0x79, 0) + done(0xFE)
             return out + done(count=count)
