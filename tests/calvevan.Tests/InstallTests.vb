@@ -6,6 +6,17 @@ Public Class InstallTests
     ''' Runs InstallFrm, as the licence-mode page shows it, until its timer hides it.
     ''' </summary>
     Private Function Install(ByVal FullMode As Boolean, ByVal SrcPath As String, ByVal OperativeDB As String, ByVal ParamArray Archives() As String) As InstallFrm
+        Prepare(FullMode, SrcPath, OperativeDB, Archives)
+        Dim Frm As New InstallFrm
+        Frm.Show()
+        Assert.True(Pump(Function() Not Frm.Visible))
+        Return Frm
+    End Function
+
+    ''' <summary>
+    ''' Sets what the earlier pages store, with no error recorded yet and no error page loaded.
+    ''' </summary>
+    Private Sub Prepare(ByVal FullMode As Boolean, ByVal SrcPath As String, ByVal OperativeDB As String, ByVal Archives() As String)
         Application.CurrentCulture = New Globalization.CultureInfo("en-US")
         UseStandIn()
         With IntFunction.MyInfo
@@ -19,14 +30,11 @@ Public Class InstallTests
             IntFunction.MyInfo(Index) = If(Index < Archives.Length, Archives(Index), Nothing)
         Next
         WizardForms.FunctionalLimitationsFrm.RBFull.Checked = FullMode
+        IntFunction.MyInfo.GetErrMsg.Clear()
+        IntFunction.MyInfo.GetErrDump.Clear()
         WizardForms.CompliteFrm.Hide()
-        WizardForms.ErrDlgFrm.Hide()
-
-        Dim Frm As New InstallFrm
-        Frm.Show()
-        Assert.True(Pump(Function() Not Frm.Visible))
-        Return Frm
-    End Function
+        WizardForms.ErrDlgFrm = Nothing
+    End Sub
 
     Private Function DistBin() As String
         Return Path.Combine(StubsFolder, "dist") & "\Bin\"
@@ -34,7 +42,15 @@ Public Class InstallTests
 
     <Fact>
     Public Sub FullInstallCopiesRestoresLicensesAndMakesShortcuts()
-        Dim Frm As InstallFrm = Install(True, DistBin, "oper_full", "arch_full1", "arch_full2")
+        Dim LicenseFile As String = InstallPath & ".lic"
+        File.WriteAllBytes(LicenseFile, License)
+        License = Nothing ' the licence reaches MyInfo only through the page
+        Prepare(True, DistBin, "oper_full", {"arch_full1", "arch_full2"})
+        WizardForms.FunctionalLimitationsFrm.Show()
+        WizardForms.FunctionalLimitationsFrm.TextBox1.Text = LicenseFile
+        WizardForms.FunctionalLimitationsFrm.btnInstall.PerformClick()
+        Dim Frm As InstallFrm = WizardForms.InstallFrm
+        Assert.True(Pump(Function() Not Frm.Visible))
 
         Assert.True(WizardForms.CompliteFrm.Visible)
         Assert.Equal(Frm.ProgressBar1.Maximum, Frm.ProgressBar1.Value)
@@ -70,7 +86,11 @@ Public Class InstallTests
         Install(False, NoBackups & "\", "oper_missing")
 
         Assert.True(WizardForms.ErrDlgFrm.Visible)
-        Assert.Contains(IntFunction.MyInfo.GetErrMsg, Function(Msg) Msg.StartsWith("Cannot open backup device"))
+        Dim Item As ListViewItem = WizardForms.ErrDlgFrm.ListView1.Items.Cast(Of ListViewItem).Single
+        Assert.StartsWith("Cannot open backup device", Item.Text)
+        Assert.Equal(IntFunction.MyInfo.GetErrMsg, {Item.Text})
+        Assert.Equal(IntFunction.MyInfo.GetErrDump, {CStr(Item.Tag)})
+        Assert.Contains(Item.Text, File.ReadAllText(Item.Tag))
         Assert.False(File.Exists(Path.Combine(DataFolder, "oper_missing.mdf")))
     End Sub
 

@@ -1,0 +1,36 @@
+Public Class WizardPagesTests
+    <Fact>
+    Public Sub WelcomeFrmShowsTheRequirementsAndReqFrmGoesBack()
+        ' WelcomeFrm's Load shows the language dialog modally; the timer answers it as a user does.
+        Dim Answer As New Timer With {.Interval = 50}
+        AddHandler Answer.Tick, Sub()
+                                    If WizardForms.LanguageSelectionDialog.Visible Then
+                                        Answer.Stop()
+                                        WizardForms.LanguageSelectionDialog.ComboBox1.SelectedIndex = 0
+                                        WizardForms.LanguageSelectionDialog.OK_Button.PerformClick()
+                                    End If
+                                End Sub
+        Answer.Start()
+        WizardForms.WelcomeFrm.Show()
+        Answer.Dispose()
+
+        WizardForms.WelcomeFrm.btnPrerequres.PerformClick()
+        Assert.False(WizardForms.WelcomeFrm.Visible)
+        Assert.True(WizardForms.ReqFrm.Visible)
+
+        WizardForms.ReqFrm.btnNextStep.PerformClick()
+        Assert.False(WizardForms.ReqFrm.Visible)
+        Assert.True(WizardForms.WelcomeFrm.Visible)
+        WizardForms.WelcomeFrm.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub LicenseFrmAcceptGoesToCheckUpFrm()
+        WizardForms.LicenseFrm.Show()
+        WizardForms.LicenseFrm.btnAssume.PerformClick()
+
+        Assert.False(WizardForms.LicenseFrm.Visible)
+        Assert.True(WizardForms.CheckUpFrm.Visible)
+        WizardForms.CheckUpFrm.Hide()
+    End Sub
+End Class
