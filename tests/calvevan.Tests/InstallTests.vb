@@ -5,13 +5,12 @@ Public Class InstallTests
     ''' <summary>
     ''' Runs InstallFrm, as the licence-mode page shows it, until its timer hides it.
     ''' </summary>
-    Private Function Install(ByVal FullMode As Boolean, ByVal SrcPath As String, ByVal OperativeDB As String, ByVal ParamArray Archives() As String) As InstallFrm
+    Private Sub Install(ByVal FullMode As Boolean, ByVal SrcPath As String, ByVal OperativeDB As String, ByVal ParamArray Archives() As String)
         Prepare(FullMode, SrcPath, OperativeDB, Archives)
         Dim Frm As New InstallFrm
         Frm.Show()
         Assert.True(Pump(Function() Not Frm.Visible))
-        Return Frm
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Sets what the earlier pages store, with no error recorded yet and no error page loaded.
