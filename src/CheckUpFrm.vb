@@ -340,11 +340,12 @@ Public Class CheckUpFrm
                 Dim sProcessStartInfo As New ProcessStartInfo
                 Dim x As Regex = New Regex("/D")
                 Dim ResultString As String
-                ' Strips every non-digit from the button name. For example, "btnInstall_Sql2008"
-                ' gives "2008", and "btnInstall_FW" gives an empty string.
-                ResultString = Regex.Replace(sender.name, "\D", "")
+                ' Strips the prefix from the button name, which leaves the link label's suffix. For
+                ' example, "btnInstall_Sql2008" gives "Sql2008", whose link is LinkLabelSql2008;
+                ' "btnInstall_FW" gives "FW", whose link is LinkFW.
+                ResultString = Regex.Replace(sender.name, "^btnInstall_", "")
 
-                sProcessStartInfo.FileName = gbCheckUpComponents.Controls("LinkLabel" & ResultString).Tag
+                sProcessStartInfo.FileName = gbCheckUpComponents.Controls(If(ResultString = "FW", "LinkFW", "LinkLabel" & ResultString)).Tag
 
                 Dim nProcess As Process = Process.Start(sProcessStartInfo)
                 ' When express mode holds, End quits the whole application right after launching,

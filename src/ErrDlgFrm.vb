@@ -6,7 +6,7 @@ Public Class ErrDlgFrm
 
     Private Sub BtnSendViaEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendViaEmail.Click
         Dim client As New SmtpClient()
-        client.Credentials = New System.Net.NetworkCredential("notice@vendor.example", "<smtp-password>")
+        ' The account comes with the server from the mailSettings section of the config file.
         Dim message As New MailMessage
         With message
             .From = New MailAddress("notice@vendor.example")
@@ -16,7 +16,7 @@ Public Class ErrDlgFrm
             For Each file In MyInfo.GetErrDump
                 .Attachments.Add(New Attachment(file))
             Next
-            .IsBodyHtml = True
+            .IsBodyHtml = False
             .Priority = MailPriority.High
             .Body = "Данное сообщение подготовлено и отправлено помощником установки bb install. Отвечать на него не надо." & vbCrLf & "Информация об возникших ошибках в процессе установки находятся во вложенных файлах."
         End With
@@ -28,6 +28,9 @@ Public Class ErrDlgFrm
             MessageBox.Show(GetResourceValue("ErrorSendingDumpMessageText") & exMsgError.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             errCount += 1
         End Try
+        ' Releases the attachments' dump files before the cleanup script removes them.
+        message.Dispose()
+        client.Dispose()
         ' The drive is the root of the source path, so "D:\setup" gives "D:\". Cleanup is skipped
         ' when that drive is a CD drive.
         Dim cleanupDir As New System.IO.DriveInfo(IO.Path.GetPathRoot(MyInfo.MySrcPath))
@@ -47,7 +50,7 @@ Public Class ErrDlgFrm
             End Try
         End If
         Dim message4Text As String = GetResourceValue("Message4Text")
-        If message4Text.IndexOf("{") > 0 Then
+        If message4Text.IndexOf("{") > -1 Then
             ' Fills {0} with the user's temp folder.
             message4Text = String.Format(message4Text, My.Computer.FileSystem.SpecialDirectories.Temp)
         End If
@@ -61,7 +64,7 @@ Public Class ErrDlgFrm
 
     Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
         Dim message4Text As String = GetResourceValue("Message4Text")
-        If message4Text.IndexOf("{") > 0 Then
+        If message4Text.IndexOf("{") > -1 Then
             message4Text = String.Format(message4Text, My.Computer.FileSystem.SpecialDirectories.Temp)
         End If
         MessageBox.Show(message4Text, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)

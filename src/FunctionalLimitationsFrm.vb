@@ -43,8 +43,8 @@ Public Class FunctionalLimitationsFrm
                 .ShowHelp = False
                 .ShowReadOnly = True
                 .Title = GlobalizationClass.GetResourceValue("btnBrowseLicenseText")
-                .ShowDialog()
-                TextBox1.Text = .FileName
+                ' Cancel keeps the path already chosen.
+                If .ShowDialog() = DialogResult.OK Then TextBox1.Text = .FileName
             End With
         End Using
     End Sub

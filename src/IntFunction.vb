@@ -80,6 +80,7 @@ Public Class IntFunction
                             If Not IsNothing(tmpSetupKey) Then
                                 If tmpSqlKey.GetSubKeyNames.Length() >= 3 Then
                                     tmpSetupKey.Close()
+                                    srKey.Close()
                                     ' The returned key is still open, and the caller must close
                                     ' it. A match needs an MSSQLServer subkey and at least three
                                     ' subkeys. Unlike GetSQLDataPath, no ToLower is applied to the
@@ -188,6 +189,8 @@ Public Class IntFunction
             ' where the last job stopped.
             m = 0
         End If
+        fmt.Dispose()
+        f.Dispose()
     End Sub
 
 #Region "ФУНКЦИИ РАБОТЫ С ФАЙЛАМИ"
@@ -234,7 +237,7 @@ Public Class IntFunction
             Dim Msg2 As String = "Информация о приложении: " & vbCrLf & _
                                   "Каталог запуска: " & My.Application.Info.DirectoryPath & vbCrLf & _
                                   "Имя сборки: " & My.Application.Info.AssemblyName & vbCrLf & _
-                                  "Версия сборки: " & FileVersionInfo.GetVersionInfo("calvevan.exe").ProductVersion & vbCrLf
+                                  "Версия сборки: " & FileVersionInfo.GetVersionInfo(IO.Path.Combine(My.Application.Info.DirectoryPath, "calvevan.exe")).ProductVersion & vbCrLf
 
             Dim Msg4 As String = "Пользователь является администратором:" & _
                                   My.User.IsInRole(BuiltInRole.Administrator) & vbCrLf & _
@@ -266,7 +269,7 @@ Public Class IntFunction
             MyInfo.AddErrDump = DumpFilePath
             MyInfo.AddErrMsg = ex.Message
         Catch exw As Exception
-            MessageBox.Show((GlobalizationClass.GetResourceValue("CriticalErrorWhileWritingDumpMessageText") + ex.Message), GlobalizationClass.GetResourceValue("frmHeaderText"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show((GlobalizationClass.GetResourceValue("CriticalErrorWhileWritingDumpMessageText") + exw.Message), GlobalizationClass.GetResourceValue("frmHeaderText"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End 'Критическая ошибка - если не можем записать дамп - выходим из программы
         End Try
     End Sub
@@ -476,13 +479,14 @@ Public Class IntFunction
 
     Public Shared Function GetSoftwareInfoWin8(ByVal AppName As String, Optional ByVal UseLike As Boolean = False) As Boolean
         Try
-            Return GetSoftwareInfoCommon(AppName, "\SOFTWARE\Classes\Installer\Products", UseLike)
+            ' Installer product entries name their product in ProductName, not DisplayName.
+            Return GetSoftwareInfoCommon(AppName, "SOFTWARE\Classes\Installer\Products", UseLike, "ProductName")
         Catch exp As Exception
             'Escape
         End Try
     End Function
 
-    Private Shared Function GetSoftwareInfoCommon(ByVal AppName As String, ByVal RegPath As String, Optional ByVal UseLike As Boolean = False) As Boolean
+    Private Shared Function GetSoftwareInfoCommon(ByVal AppName As String, ByVal RegPath As String, Optional ByVal UseLike As Boolean = False, Optional ByVal NameValue As String = "DisplayName") As Boolean
         Dim UninstallRegKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey(RegPath)
         ' If the key cannot be opened, this throws. The public wrappers catch it and return False,
         ' as they do when nothing matches.
@@ -490,13 +494,13 @@ Public Class IntFunction
 
         For Each key As String In subkeyArr
             If UseLike Then
-                ' Appending "" turns a missing DisplayName into an empty string. With UseLike, any
+                ' Appending "" turns a missing name value into an empty string. With UseLike, any
                 ' entry containing AppName counts, and the match is case-sensitive.
-                If (UninstallRegKey.OpenSubKey(key).GetValue("DisplayName") & "").indexof(AppName) > -1 Then
+                If (UninstallRegKey.OpenSubKey(key).GetValue(NameValue) & "").indexof(AppName) > -1 Then
                     Return True
                 End If
             Else
-                If UninstallRegKey.OpenSubKey(key).GetValue("DisplayName") & "" = AppName Then
+                If UninstallRegKey.OpenSubKey(key).GetValue(NameValue) & "" = AppName Then
                     Return True
                 End If
             End If

@@ -1,7 +1,7 @@
 Imports System.Globalization
 
 ''' <summary>
-''' Any item containing "English" picks en-US; every other item picks ru-RU.
+''' Any item containing "English" picks en-US; every other item, or none, picks ru-RU.
 ''' </summary>
 Public Class LanguageSelectionDialog
 
@@ -9,7 +9,7 @@ Public Class LanguageSelectionDialog
 
         Dim cInfo As CultureInfo = Application.CurrentCulture
 
-        If ComboBox1.SelectedItem.ToString.IndexOf("English") > -1 Then
+        If (ComboBox1.SelectedItem & "").IndexOf("English") > -1 Then
             cInfo = New CultureInfo("en-us")
         Else
             cInfo = New CultureInfo("ru-ru")
@@ -38,7 +38,7 @@ Public Class LanguageSelectionDialog
             ComboBox1.Items.Add(name)
         Next
 
-        ' A name missing from the list gives index -1, leaving nothing selected.
+        ' A name missing from the list gives index -1, leaving nothing selected, so OK picks ru-RU.
         ComboBox1.SelectedIndex = ComboBox1.Items.IndexOf(GlobalizationClass.GetCurrentCultureName())
     End Sub
 

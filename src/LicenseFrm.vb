@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class LicenseFrm
     Private Sub BtnNoAssume_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNoAssume.Click
-        btnAssume.Image = My.Resources.button_nextbackquit_pressed
+        btnNoAssume.Image = My.Resources.button_nextbackquit_pressed
 
         MessageBox.Show(GlobalizationClass.GetResourceValue("AgreementValidationWarningMessageText"), _
                         Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -11,7 +11,7 @@ Public Class LicenseFrm
     End Sub
 
     Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        btnAssume.Image = My.Resources.button_nextbackquit_pressed
+        btnExit.Image = My.Resources.button_nextbackquit_pressed
         Me.Close()
     End Sub
 

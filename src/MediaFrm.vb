@@ -12,22 +12,24 @@ Public Class MediaFrm
         Next ctr
         'Заполнение
         AddHandler TreeView1.NodeMouseDoubleClick, AddressOf ClickHandler 'обработчик для проигрывания
-        ' Replace collapses the doubled separator when the parent is a drive root, e.g. "C:\"
-        ' gives "C:\\Media\" and becomes "C:\Media\".
-        Dim MediaPath As Object = String.Format("{0}\Media\", New System.IO.DirectoryInfo(IntFunction.MyInfo.MySrcPath).Parent.FullName).Replace("\\", "\") 'путь где лежат записи
+        ' TrimEnd drops the separator that a drive root ends with, so "C:\" gives "C:\Media\";
+        ' a share such as "\\server\share" keeps its leading separators.
+        Dim MediaPath As Object = String.Format("{0}\Media\", New System.IO.DirectoryInfo(IntFunction.MyInfo.MySrcPath).Parent.FullName.TrimEnd("\"c)) 'путь где лежат записи
         TreeView1.Nodes.Clear()
         ' Without the catalogue the tree stays empty.
         If IO.File.Exists(MediaPath & "bbmedia.xml") Then 'если файл с описанием записей(bbmedia.xml) существует, то получаем описание содержащихся там записей
             Dim Fs As New System.IO.FileStream(MediaPath & "bbmedia.xml", System.IO.FileMode.Open, System.IO.FileAccess.Read)
             Dim xp_doc As New System.Xml.XPath.XPathDocument(Fs)
+            Fs.Close()
             Dim MediaName As String = ""
             Dim dir As New System.IO.DirectoryInfo(CStr(MediaPath))
             Try
                 For Each FileObj As System.IO.FileInfo In dir.GetFiles("*.avi")
                     ' Catalogue elements are keyed by the lower-cased file name, e.g. "Intro.AVI"
-                    ' is looked up as /Media/intro.avi; files without an entry are not listed.
-                    If xp_doc.CreateNavigator.SelectSingleNode("/Media/" & FileObj.Name.ToLower) IsNot Nothing Then
-                        MediaName = xp_doc.CreateNavigator.SelectSingleNode("/Media/" & FileObj.Name.ToLower).Value & ""
+                    ' is looked up as the element intro.avi under Media; files without an entry,
+                    ' such as names that no element can have, are not listed.
+                    If xp_doc.CreateNavigator.SelectSingleNode("/Media/*[name()=""" & FileObj.Name.ToLower & """]") IsNot Nothing Then
+                        MediaName = xp_doc.CreateNavigator.SelectSingleNode("/Media/*[name()=""" & FileObj.Name.ToLower & """]").Value & ""
                         Dim current As New TreeNode
                         With current
                             .Text = MediaName
@@ -60,6 +62,8 @@ Public Class MediaFrm
                     ' Returns only once the player process has exited, so the flag stays True for
                     ' the whole playback.
                     Do 'цикл, из которого выходим, когда процесс закрылся
+                        ' DoEvents keeps the form answering, so a further request gets the warning.
+                        Application.DoEvents()
                         System.Threading.Thread.Sleep(1)
                         If myProcess.HasExited Then Exit Do Else Continue Do
                     Loop
@@ -70,6 +74,7 @@ Public Class MediaFrm
                 Exit Sub
             Catch ex As Exception
                 IntFunction.WriteDump(ex)
+                MessageBox.Show(GlobalizationClass.GetResourceValue("ErrorMessageText") & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub

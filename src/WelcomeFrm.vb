@@ -4,9 +4,8 @@ Public Class WelcomeFrm
         ' Runs before LocalizeForm so the form is localized in the language just chosen.
         LanguageSelectionDialog.ShowDialog()
         GlobalizationClass.LocalizeForm(CType(Me, Form))
-        ' Appends to the label's existing text. The relative file name is resolved against the
-        ' current directory.
-        lblVersion.Text &= FileVersionInfo.GetVersionInfo("calvevan.exe").ProductVersion
+        ' Appends to the label's existing text. The file is the one in the program's own folder.
+        lblVersion.Text &= FileVersionInfo.GetVersionInfo(IO.Path.Combine(My.Application.Info.DirectoryPath, "calvevan.exe")).ProductVersion
         ' GetPathRoot takes the drive of the current directory, e.g. "D:\setup" gives "D:\".
         ' Anything other than a CD-ROM drive switches to express mode.
         If New IO.DriveInfo(IO.Path.GetPathRoot(My.Computer.FileSystem.CurrentDirectory)).DriveType <> IO.DriveType.CDRom Then

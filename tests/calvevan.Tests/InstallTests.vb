@@ -47,6 +47,19 @@ Public Class InstallTests
         Prepare(True, DistBin, "oper_full", {"arch_full1", "arch_full2"})
         WizardForms.FunctionalLimitationsFrm.Show()
         WizardForms.FunctionalLimitationsFrm.TextBox1.Text = LicenseFile
+        ' Browsing again and cancelling keeps the chosen file.
+        Dim Cancel As New Timer With {.Interval = 50}
+        AddHandler Cancel.Tick, Sub()
+                                    Dim Dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(F) F.Modal)
+                                    If Dialog IsNot Nothing Then
+                                        Cancel.Stop()
+                                        Dialog.DialogResult = DialogResult.Cancel
+                                    End If
+                                End Sub
+        Cancel.Start()
+        WizardForms.FunctionalLimitationsFrm.btnBrowseLicense.PerformClick()
+        Cancel.Dispose()
+        Assert.Equal(LicenseFile, WizardForms.FunctionalLimitationsFrm.TextBox1.Text)
         WizardForms.FunctionalLimitationsFrm.btnInstall.PerformClick()
         Dim Frm As InstallFrm = WizardForms.InstallFrm
         Assert.True(Pump(Function() Not Frm.Visible))
@@ -82,7 +95,11 @@ Public Class InstallTests
         Directory.CreateDirectory(NoBackups)
         File.WriteAllText(Path.Combine(NoBackups, "Edocs.exe"), "")
 
+        ' The dump is written whatever the current folder is.
+        Dim StartFolder As String = CurDir()
+        ChDir(NoBackups)
         Install(False, NoBackups & "\", "oper_missing")
+        ChDir(StartFolder)
 
         Assert.True(WizardForms.ErrDlgFrm.Visible)
         Dim Item As ListViewItem = WizardForms.ErrDlgFrm.ListView1.Items.Cast(Of ListViewItem).Single

@@ -2,6 +2,7 @@ Public Class LanguageTests
     <Theory>
     <InlineData(0, "en-US", "bb workspace Setup Wizard", "Install")>
     <InlineData(1, "ru-RU", "Помощник установки системы bb workspace", "Поехали!")>
+    <InlineData(-1, "ru-RU", "Помощник установки системы bb workspace", "Поехали!")>
     Public Sub ChosenLanguageLocalizesWelcomeFrm(ByVal Index As Integer, ByVal Culture As String, ByVal Title As String, ByVal InstallText As String)
         Dim Dialog As New LanguageSelectionDialog
         Dialog.Show()

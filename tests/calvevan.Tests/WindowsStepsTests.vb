@@ -19,10 +19,13 @@ Public Class WindowsStepsTests
         Found.Hide()
 
         ' Without any SQL Server in the registry, Next stays disabled however often the timer ticks.
+        ' Management Studio is still found among the installer's products, by its ProductName.
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall")
+        Registry.LocalMachine.CreateSubKey("SOFTWARE\Classes\Installer\Products\1D2E3F").SetValue("ProductName", "Microsoft SQL Server 2012 Management Studio")
         Dim Empty As New CheckUpFrm
         Empty.Show()
         Assert.True(Empty.btnInstall_Sql2012.Enabled)
+        Assert.False(Empty.btnInstall_SqlMS.Enabled)
         Pump(Function() False, 1)
         Assert.False(Empty.btnNextStep.Enabled)
         Empty.Hide()

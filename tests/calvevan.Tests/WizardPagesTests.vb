@@ -11,8 +11,19 @@ Public Class WizardPagesTests
                                     End If
                                 End Sub
         Answer.Start()
+        ' Started from another folder, the page still reads its version from the program's file.
+        ' An error in Load is recorded, not left to Mono's modal error dialog.
+        Dim LoadError As Exception = Nothing
+        Dim Record As Threading.ThreadExceptionEventHandler = Sub(Sender, E) LoadError = E.Exception
+        AddHandler Application.ThreadException, Record
+        Dim StartFolder As String = CurDir()
+        ChDir(Path.GetTempPath())
         WizardForms.WelcomeFrm.Show()
+        ChDir(StartFolder)
+        RemoveHandler Application.ThreadException, Record
         Answer.Dispose()
+        Assert.Null(LoadError)
+        Assert.EndsWith(Diagnostics.FileVersionInfo.GetVersionInfo(GetType(WelcomeFrm).Assembly.Location).ProductVersion, WizardForms.WelcomeFrm.lblVersion.Text)
 
         WizardForms.WelcomeFrm.btnPrerequres.PerformClick()
         Assert.False(WizardForms.WelcomeFrm.Visible)
