@@ -33,8 +33,8 @@ Public Class ErrDlgFrm
         client.Dispose()
         ' The drive is the root of the source path, so "D:\setup" gives "D:\". Cleanup is skipped
         ' when that drive is a CD drive.
-        Dim cleanupDir As New System.IO.DriveInfo(IO.Path.GetPathRoot(MyInfo.MySrcPath))
-        If cleanupDir.DriveType <> DriveType.CDRom Then
+        Dim cleanupDrive As New System.IO.DriveInfo(IO.Path.GetPathRoot(MyInfo.MySrcPath))
+        If cleanupDrive.DriveType <> DriveType.CDRom Then
             Try
                 If CreateCmdFile("cleanup.bat") Then
                     If Not StartProcess(MyInfo.MyInstallPath, "cleanup.bat") Then
@@ -68,8 +68,8 @@ Public Class ErrDlgFrm
             message4Text = String.Format(message4Text, My.Computer.FileSystem.SpecialDirectories.Temp)
         End If
         MessageBox.Show(message4Text, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Dim cleanupDir As New System.IO.DriveInfo(IO.Path.GetPathRoot(MyInfo.MySrcPath))
-        If cleanupDir.DriveType <> DriveType.CDRom Then
+        Dim cleanupDrive As New System.IO.DriveInfo(IO.Path.GetPathRoot(MyInfo.MySrcPath))
+        If cleanupDrive.DriveType <> DriveType.CDRom Then
             If CreateCmdFile("cleanup.bat") Then
                 If Not StartProcess(MyInfo.MyInstallPath, "cleanup.bat") Then
                     errCount += 1
@@ -82,11 +82,11 @@ Public Class ErrDlgFrm
         End
     End Sub
 
-    Private Sub CheckUpFrm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub ErrDlgFrm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         RemoveHandler FormClosing, AddressOf IntFunction.ClosingMethod
     End Sub
 
-    Private Sub CheckUpFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ErrDlgFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LocalizeForm(Me)
         ' This handler is removed again in the Disposed handler, so the two must stay paired.
         AddHandler FormClosing, AddressOf IntFunction.ClosingMethod

@@ -13,7 +13,7 @@ Public Class FunctionalLimitationsFrm
         Me.Close()
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, _
+    Private Sub RBFull_CheckedChanged(ByVal sender As System.Object, _
                                             ByVal e As System.EventArgs) Handles RBFull.CheckedChanged
         ' These radio buttons are drawn as image buttons, so the checked state is shown by
         ' swapping the image.

@@ -26,7 +26,7 @@ Public Class InstallFrm
             .Items(.Items.Count - 1).EnsureVisible()
         End With
     End Sub
-    Private Sub DoneFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub InstallFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GlobalizationClass.LocalizeForm(Me)
         AddHandler Me.FormClosing, AddressOf ClosingMethod
         ' Every child of Panel2 is cast to Button, so that panel must hold only buttons.

@@ -13,7 +13,7 @@ Public Class PlacementFrm
         Me.Close()
     End Sub
 
-    Private Sub CheckUpFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PlacementFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Calvevan.GlobalizationClass.LocalizeForm(Me)
         AddHandler Me.FormClosing, AddressOf IntFunction.ClosingMethod
@@ -21,25 +21,25 @@ Public Class PlacementFrm
 
         ' The loop variable is typed Button, so every control in Panel2 must be a Button or the
         ' cast throws.
-        For Each conjure As Button In Me.SplitContainer1.Panel2.Controls
-            AddHandler conjure.MouseMove, AddressOf IntFunction.MouseMoveHandler
-            AddHandler conjure.MouseLeave, AddressOf IntFunction.MouseLeaveHandler
+        For Each ctrl As Button In Me.SplitContainer1.Panel2.Controls
+            AddHandler ctrl.MouseMove, AddressOf IntFunction.MouseMoveHandler
+            AddHandler ctrl.MouseLeave, AddressOf IntFunction.MouseLeaveHandler
             System.Threading.Thread.Sleep(1)
         Next
 
-        For Each conjure In Me.gbPlacements.Controls
-            If TypeOf conjure Is Button Then
-                AddHandler CType(conjure, Button).MouseMove, AddressOf MouseMoveHandler
-                AddHandler CType(conjure, Button).MouseLeave, AddressOf MouseLeaveHandler
+        For Each ctrl In Me.gbPlacements.Controls
+            If TypeOf ctrl Is Button Then
+                AddHandler CType(ctrl, Button).MouseMove, AddressOf MouseMoveHandler
+                AddHandler CType(ctrl, Button).MouseLeave, AddressOf MouseLeaveHandler
                 System.Threading.Thread.Sleep(1)
             End If
         Next
 
 
-        For Each conjure In Me.gbShortcuts.Controls
-            If TypeOf conjure Is CheckBox Then
-                AddHandler CType(conjure, CheckBox).MouseMove, AddressOf IntFunction.CheckBoxMouseMoveMethod
-                AddHandler CType(conjure, CheckBox).MouseLeave, AddressOf IntFunction.CheckBoxMouseLeaveMethod
+        For Each ctrl In Me.gbShortcuts.Controls
+            If TypeOf ctrl Is CheckBox Then
+                AddHandler CType(ctrl, CheckBox).MouseMove, AddressOf IntFunction.CheckBoxMouseMoveMethod
+                AddHandler CType(ctrl, CheckBox).MouseLeave, AddressOf IntFunction.CheckBoxMouseLeaveMethod
                 System.Threading.Thread.Sleep(1)
             End If
         Next

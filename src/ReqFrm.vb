@@ -12,7 +12,7 @@ Public Class ReqFrm
         Me.Close()
     End Sub
 
-    Private Sub LicenseFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReqFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LocalizeForm(Me)
         ' Attached here rather than with Handles; the Close in BtnExit_Click raises FormClosing
         ' and so runs ClosingMethod.

@@ -19,7 +19,7 @@ Public Class WelcomeFrm
         For Each co In Me.Controls
             If TypeOf co Is Button Then
                 AddHandler DirectCast(co, Button).Click, _
-                           New EventHandler(AddressOf LinkClickedHandler)
+                           New EventHandler(AddressOf BtnClickHandler)
                 AddHandler DirectCast(co, Button).MouseMove, _
                            New Windows.Forms.MouseEventHandler(AddressOf MouseMoveHandler)
                 AddHandler DirectCast(co, Button).MouseLeave, _
@@ -27,7 +27,7 @@ Public Class WelcomeFrm
             End If
         Next
     End Sub
-    Private Sub LinkClickedHandler(ByVal sender As Object, _
+    Private Sub BtnClickHandler(ByVal sender As Object, _
                             ByVal e As System.EventArgs)
         sender.image = My.Resources._12button_pressed
         ' Buttons are told apart by Name, so renaming a button in the designer still matches.
