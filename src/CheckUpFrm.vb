@@ -338,7 +338,6 @@ Public Class CheckUpFrm
                 sender.enabled = False
             Else
                 Dim sProcessStartInfo As New ProcessStartInfo
-                Dim x As Regex = New Regex("/D")
                 Dim ResultString As String
                 ' Strips the prefix from the button name, which leaves the link label's suffix. For
                 ' example, "btnInstall_Sql2008" gives "Sql2008", whose link is LinkLabelSql2008;

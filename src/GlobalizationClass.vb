@@ -25,41 +25,39 @@ Class GlobalizationClass
         InitializeManager()
         ' Looks up by Application.CurrentCulture. A missing key gives Nothing, which callers treat
         ' as "keep the existing text".
-        Dim resourceValue As String = rm.GetString(resourceName, Application.CurrentCulture)
-        Return resourceValue
+        Return rm.GetString(resourceName, Application.CurrentCulture)
     End Function
     Public Shared Function GetCurrentCultureName() As String
         'get the current culture name
-        Dim currentCultureInfo As CultureInfo = CultureInfo.CurrentCulture
-        Return currentCultureInfo.EnglishName
+        Return CultureInfo.CurrentCulture.EnglishName
     End Function
     Private Shared Function GetResourceNameForControl(ByVal control As Control) As String
-        Dim resourceName As [String] = [String].Empty
+        Dim resourceName As String = String.Empty
         If control IsNot Nothing Then
             ' The key is the control name plus "Text", so btnCancel reads "btnCancelText". A
             ' Nothing control gives an empty key.
-            resourceName = [String].Format("{0}Text", control.Name)
+            resourceName = String.Format("{0}Text", control.Name)
         End If
         Return resourceName
     End Function
     Public Shared Sub LocalizeForm(ByVal parent As Control)
         'first localize the Form itself
         If parent.GetType().BaseType.FullName = "System.Windows.Forms.Form" Then
-            Dim resourceValue As [String] = [String].Empty
+            Dim resourceValue As String = String.Empty
             ' Every form shares the key frmHeaderText for its title, whatever the form is named.
             resourceValue = GetResourceValue("frmHeaderText")
-            If Not [String].IsNullOrEmpty(resourceValue) Then
+            If Not String.IsNullOrEmpty(resourceValue) Then
                 parent.Text = resourceValue
             End If
         End If
         'localize all child Controls of the Form
         If parent IsNot Nothing AndAlso parent.Controls.Count > 0 Then
             For Each ctrl As Control In parent.Controls
-                Dim resourceValue As [String] = [String].Empty
+                Dim resourceValue As String = String.Empty
                 'get resource value
                 resourceValue = GetResourceValue(GetResourceNameForControl(ctrl))
                 'set object Text
-                If Not [String].IsNullOrEmpty(resourceValue) Then
+                If Not String.IsNullOrEmpty(resourceValue) Then
                     ctrl.Text = resourceValue
                 End If
                 'Recursive call for child Controls

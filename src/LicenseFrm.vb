@@ -23,7 +23,7 @@ Public Class LicenseFrm
     End Sub
 
     Private Sub BtnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        btnPrint.Image = CType(My.Resources.ResourceManager.GetObject("button_nextbackquit_pressed"), System.Drawing.Image)
+        btnPrint.Image = My.Resources.button_nextbackquit_pressed
         IntFunction.Print()
     End Sub
 

@@ -14,7 +14,7 @@ Public Class MediaFrm
         AddHandler TreeView1.NodeMouseDoubleClick, AddressOf ClickHandler 'обработчик для проигрывания
         ' TrimEnd drops the separator that a drive root ends with, so "C:\" gives "C:\Media\";
         ' a share such as "\\server\share" keeps its leading separators.
-        Dim MediaPath As Object = String.Format("{0}\Media\", New System.IO.DirectoryInfo(IntFunction.MyInfo.MySrcPath).Parent.FullName.TrimEnd("\"c)) 'путь где лежат записи
+        Dim MediaPath As String = String.Format("{0}\Media\", New System.IO.DirectoryInfo(IntFunction.MyInfo.MySrcPath).Parent.FullName.TrimEnd("\"c)) 'путь где лежат записи
         TreeView1.Nodes.Clear()
         ' Without the catalogue the tree stays empty.
         If IO.File.Exists(MediaPath & "bbmedia.xml") Then 'если файл с описанием записей(bbmedia.xml) существует, то получаем описание содержащихся там записей
@@ -22,7 +22,7 @@ Public Class MediaFrm
             Dim xp_doc As New System.Xml.XPath.XPathDocument(Fs)
             Fs.Close()
             Dim MediaName As String = ""
-            Dim dir As New System.IO.DirectoryInfo(CStr(MediaPath))
+            Dim dir As New System.IO.DirectoryInfo(MediaPath)
             Try
                 For Each FileObj As System.IO.FileInfo In dir.GetFiles("*.avi")
                     ' Catalogue elements are keyed by the lower-cased file name, e.g. "Intro.AVI"

@@ -3,7 +3,7 @@ Public Class WelcomeFrm
     Private Sub WelcomeFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Runs before LocalizeForm so the form is localized in the language just chosen.
         LanguageSelectionDialog.ShowDialog()
-        GlobalizationClass.LocalizeForm(CType(Me, Form))
+        GlobalizationClass.LocalizeForm(Me)
         ' Appends to the label's existing text. The file is the one in the program's own folder.
         lblVersion.Text &= FileVersionInfo.GetVersionInfo(IO.Path.Combine(My.Application.Info.DirectoryPath, "calvevan.exe")).ProductVersion
         ' GetPathRoot takes the drive of the current directory, e.g. "D:\setup" gives "D:\".
@@ -36,13 +36,12 @@ Public Class WelcomeFrm
                 Me.Hide()
                 ReqFrm.Show()
             Case btnSite.Name
-                Dim Process As Process
                 Try
                     Dim startInfo As New ProcessStartInfo()
                     With startInfo
                         .FileName = sender.tag
                     End With
-                    Process = Process.Start(startInfo)
+                    Process.Start(startInfo)
                 Catch ex As Exception
                     WriteDump(ex)
                     Me.Hide()
@@ -58,26 +57,24 @@ Public Class WelcomeFrm
                 ' Express mode is set only in Load, off a CD-ROM. The help file then comes from
                 ' the Tag URL instead of the local help.chm.
                 If MyInfo.IsExpressMode = True Then
-                    Dim Process As Process
                     Try
                         Dim startInfo As New ProcessStartInfo()
                         With startInfo
                             .FileName = sender.tag
                         End With
-                        Process = Process.Start(startInfo)
+                        Process.Start(startInfo)
                     Catch ex As Exception
                         WriteDump(ex)
                         Me.Hide()
                         ErrDlgFrm.Show()
                     End Try
                 Else
-                    Dim Process As Process
                     Try
                         Dim startInfo As New ProcessStartInfo()
                         With startInfo
                             .FileName = CurDir() & "\" & "help.chm"
                         End With
-                        Process = Process.Start(startInfo)
+                        Process.Start(startInfo)
                     Catch ex As Exception
                         WriteDump(ex)
                         Me.Hide()
