@@ -1,6 +1,5 @@
 Imports System.Data.SqlClient
 Imports System.Threading
-Imports calvevan.ErrControlClass
 Imports calvevan.IntFunction
 Imports calvevan.GlobalizationClass
 Imports Microsoft.Win32
